@@ -1,0 +1,90 @@
+' The jobs of Form1, each through the form as the program creates and shows it.
+Public Class Form1Tests
+
+    Private Function Opened() As Form1
+        Dim form As New Form1()
+        form.Show()
+        Return form
+    End Function
+
+    Private Function Field(form As Form1, name As String) As Object
+        Return GetType(Form1).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form)
+    End Function
+
+    ' A left click in the frame, as the mouse raises it.
+    Private Sub Click(form As Form1, x As Integer, y As Integer)
+        GetType(Control).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance) _
+            .Invoke(form.PictureBox1, {New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)})
+    End Sub
+
+    ' True when the frame shows the flag held in the field named flag, top left at (flagLeft, flagTop),
+    ' at its pixel nearest the click (x, y), and the ball that the hidden table names for (x, y), top
+    ' left at (ballLeft, ballTop), at its centre.
+    Private Function Drawn(form As Form1, x As Integer, y As Integer, flag As String, flagLeft As Integer, flagTop As Integer,
+                           ballLeft As Integer, ballTop As Integer, Optional bonus As Boolean = False) As Boolean
+        Dim frame As Bitmap = form.PictureBox1.Image
+        Dim flagImage As Bitmap = Field(form, flag)
+        Dim table As Integer(,) = Field(form, If(bonus, "megaballcachés", "numcachés"))
+        Dim balls As Bitmap() = Field(form, If(bonus, "megaball", "sphere"))
+        Dim ball As Bitmap = balls(table(x, y))
+        Dim fx = Math.Min(Math.Max(x, flagLeft), flagLeft + flagImage.Width - 1)
+        Dim fy = Math.Min(Math.Max(y, flagTop), flagTop + flagImage.Height - 1)
+        Return frame.GetPixel(fx, fy) = flagImage.GetPixel(fx - flagLeft, fy - flagTop) AndAlso
+            frame.GetPixel(ballLeft + 13, ballTop + 13) = ball.GetPixel(13, 13)
+    End Function
+
+    <Fact>
+    Public Sub OpeningFillsBothHiddenTablesAndEveryBallTheyName()
+        Using form = Opened()
+            For Each t In {("numcachés", "sphere", 56), ("megaballcachés", "megaball", 46)}
+                Dim table As Integer(,) = Field(form, t.Item1)
+                Dim values = table.Cast(Of Integer)()
+                Assert.Equal(1, values.Min())
+                Assert.Equal(t.Item3, values.Max())
+                Dim balls As Bitmap() = Field(form, t.Item2)
+                Assert.All(balls.Skip(1), Sub(b) Assert.NotNull(b))
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub FiveClicksDrawMainBallsTheSixthTheBonusBallAndLaterClicksNothing()
+        Using form = Opened()
+            For n = 1 To 5
+                Click(form, 100 * n, 200)
+                Assert.True(Drawn(form, 100 * n, 200, "fvbg", 100 * n, 175, 100 * n + 12, 160))
+            Next
+            Click(form, 150, 120)
+            Assert.True(Drawn(form, 150, 120, "fvbg", 150, 95, 162, 80, bonus:=True))
+            Dim frame As Bitmap = form.PictureBox1.Image
+            Assert.Contains(Enumerable.Range(190, 300), Function(x) frame.GetPixel(x, 355).ToArgb() = Color.SandyBrown.ToArgb())
+            Click(form, 150, 300)
+            Assert.False(Drawn(form, 150, 300, "fvbg", 150, 275, 162, 260))
+            Assert.False(Drawn(form, 150, 300, "fvbg", 150, 275, 162, 260, bonus:=True))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ClearButtonPaintsTheFrameAgainAndStartsANewGrid()
+        Using form = Opened()
+            For n = 1 To 6
+                Click(form, 100 * n, 200)
+            Next
+            form.Button1.PerformClick()
+            Dim frame As Bitmap = form.PictureBox1.Image
+            For Each x In {100, 112 + 13, 300}
+                Assert.Equal(Color.NavajoWhite.ToArgb(), frame.GetPixel(x, 199).ToArgb())
+            Next
+            Click(form, 300, 350)
+            Assert.True(Drawn(form, 300, 350, "fvbg", 300, 325, 312, 310))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DonationAddressThatCannotBeOpenedReachesTheMenu()
+        Using form = Opened()
+            Assert.ThrowsAny(Of Exception)(Sub() form.RunUrl("www.author-site.example/donation.html"))
+        End Using
+    End Sub
+
+End Class
