@@ -4,9 +4,8 @@ Module fonctions
 
         If randomiz = True Then Randomize()
 
-        ' Rnd() is in [0, 1) and Math.Round rounds halves to even, so both ends get about half the
-        ' weight of inner values. For 1 to 50, 1 comes only when Rnd() * 49 < 0.5.
-        Return Math.Round(Rnd() * (jusque - entre) + entre)
+        ' Rnd() is in [0, 1), so each whole number from entre to jusque is equally likely.
+        Return Int(Rnd() * (jusque - entre + 1)) + entre
 
     End Function
 

@@ -226,11 +226,11 @@ Public Class Form1
                 bitfond = méthode_setpixel(bitfond, fvhd, px - 25, py)
                 bitfond = méthode_setpixel(bitfond, sphere(numcachés(px, py)), px - 34, py + 18)
             End If
-            If px > 590 And py > 60 Then
+            If px > 590 And py >= 60 Then
                 bitfond = méthode_setpixel(bitfond, fvbd, px - 25, py - 25)
                 bitfond = méthode_setpixel(bitfond, sphere(numcachés(px, py)), px - 40, py - 35)
             End If
-            If px < 590 And py < 60 Then
+            If px <= 590 And py < 60 Then
                 bitfond = méthode_setpixel(bitfond, fvhg, px, py)
                 bitfond = méthode_setpixel(bitfond, sphere(numcachés(px, py)), px + 15, py + 15)
             End If
@@ -245,19 +245,15 @@ Public Class Form1
                 bitfond = méthode_setpixel(bitfond, fvhd, px - 25, py)
                 bitfond = méthode_setpixel(bitfond, megaball(megaballcachés(px, py)), px - 34, py + 18)
             End If
-            If px > 590 And py > 60 Then
+            If px > 590 And py >= 60 Then
                 bitfond = méthode_setpixel(bitfond, fvbd, px - 25, py - 25)
                 bitfond = méthode_setpixel(bitfond, megaball(megaballcachés(px, py)), px - 40, py - 35)
             End If
-            If px < 590 And py < 60 Then
+            If px <= 590 And py < 60 Then
                 bitfond = méthode_setpixel(bitfond, fvhg, px, py)
                 bitfond = méthode_setpixel(bitfond, megaball(megaballcachés(px, py)), px + 15, py + 15)
             End If
-            If px < 590 And py > 60 Then
-                bitfond = méthode_setpixel(bitfond, fvbg, px, py - 25)
-                bitfond = méthode_setpixel(bitfond, megaball(megaballcachés(px, py)), px + 12, py - 40)
-            End If
-            If px = 590 And py = 60 Then
+            If px <= 590 And py >= 60 Then
                 bitfond = méthode_setpixel(bitfond, fvbg, px, py - 25)
                 bitfond = méthode_setpixel(bitfond, megaball(megaballcachés(px, py)), px + 12, py - 40)
             End If

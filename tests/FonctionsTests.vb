@@ -20,4 +20,16 @@ Public Class FonctionsTests
         Assert.Equal(Color.Red.ToArgb(), big.GetPixel(0, 0).ToArgb())
     End Sub
 
+    <Fact>
+    Public Sub AleaGivesBothEndsAsOftenAsInnerValues()
+        Dim counts(5) As Integer
+        For n = 1 To 100000
+            counts(alea(1, 4)) += 1
+        Next
+        Assert.Equal(0, counts(0) + counts(5))
+        For v = 1 To 4
+            Assert.InRange(counts(v), 23500, 26500)
+        Next
+    End Sub
+
 End Class

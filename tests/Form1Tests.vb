@@ -81,6 +81,38 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub ClickOnTheLastPixelOfTheFrameDraws()
+        Using form = Opened()
+            Dim x = form.PictureBox1.ClientSize.Width - 1
+            Dim y = form.PictureBox1.ClientSize.Height - 1
+            Click(form, x, y)
+            Assert.True(Drawn(form, x, y, "fvbd", x - 25, y - 25, x - 40, y - 35))
+        End Using
+    End Sub
+
+    ' Right of the click on the x=590 column, above it on the y=60 row, for main and bonus balls alike.
+    <Fact>
+    Public Sub ClicksOnColumn590AndRow60Draw()
+        Using form = Opened()
+            Click(form, 590, 30)
+            Assert.True(Drawn(form, 590, 30, "fvhg", 590, 30, 605, 45))
+            Click(form, 620, 60)
+            Assert.True(Drawn(form, 620, 60, "fvbd", 595, 35, 580, 25))
+            For n = 1 To 3
+                Click(form, 100 * n, 300)
+            Next
+            Click(form, 590, 200)
+            Assert.True(Drawn(form, 590, 200, "fvbg", 590, 175, 602, 160, bonus:=True))
+            form.Button1.PerformClick()
+            For n = 1 To 5
+                Click(form, 100 * n, 300)
+            Next
+            Click(form, 300, 60)
+            Assert.True(Drawn(form, 300, 60, "fvbg", 300, 35, 312, 20, bonus:=True))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub DonationAddressThatCannotBeOpenedReachesTheMenu()
         Using form = Opened()
             Assert.ThrowsAny(Of Exception)(Sub() form.RunUrl("www.author-site.example/donation.html"))
