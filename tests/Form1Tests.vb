@@ -30,7 +30,7 @@ Public Class Form1Tests
         Dim fx = Math.Min(Math.Max(x, flagLeft), flagLeft + flagImage.Width - 1)
         Dim fy = Math.Min(Math.Max(y, flagTop), flagTop + flagImage.Height - 1)
         Return frame.GetPixel(fx, fy) = flagImage.GetPixel(fx - flagLeft, fy - flagTop) AndAlso
-            frame.GetPixel(ballLeft + 13, ballTop + 13) = ball.GetPixel(13, 13)
+            frame.GetPixel(ballLeft + ball.Width \ 2, ballTop + ball.Height \ 2) = ball.GetPixel(ball.Width \ 2, ball.Height \ 2)
     End Function
 
     <Fact>
@@ -72,8 +72,8 @@ Public Class Form1Tests
             Next
             form.Button1.PerformClick()
             Dim frame As Bitmap = form.PictureBox1.Image
-            For Each x In {100, 112 + 13, 300}
-                Assert.Equal(Color.NavajoWhite.ToArgb(), frame.GetPixel(x, 199).ToArgb())
+            For Each p In {New Point(100, 199), New Point(125, 173), New Point(600, 199), New Point(300, 355)}
+                Assert.Equal(Color.NavajoWhite.ToArgb(), frame.GetPixel(p.X, p.Y).ToArgb())
             Next
             Click(form, 300, 350)
             Assert.True(Drawn(form, 300, 350, "fvbg", 300, 325, 312, 310))
