@@ -94,6 +94,8 @@ Module fonctions
         Dim graph = Graphics.FromImage(bit)
         Dim font As New System.Drawing.Font(police, taillepolice, forme)
         graph.DrawString(txt, font, couleur, l, t)
+        font.Dispose()
+        graph.Dispose()
         Return bit
     End Function
 

@@ -39,7 +39,10 @@ Public Class Form1
         Dim zonedgraph As Graphics = Graphics.FromImage(bit)
         'On définit la zone rectangulaire.
         Dim rect As New Rectangle(l, t, w, h)
-        zonedgraph.FillRectangle(New SolidBrush(couleur), rect)
+        Dim pinceau As New SolidBrush(couleur)
+        zonedgraph.FillRectangle(pinceau, rect)
+        pinceau.Dispose()
+        zonedgraph.Dispose()
         Return bit
     End Function
 
@@ -168,6 +171,8 @@ Public Class Form1
     Sub remplissagenumcachés()
         Dim i As Integer = 0
         Dim j As Integer
+        ' Seeded from the clock, so each start hides other numbers.
+        Randomize()
         Do
             j = 0
             Do

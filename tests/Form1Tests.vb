@@ -47,6 +47,19 @@ Public Class Form1Tests
         End Using
     End Sub
 
+    ' Rnd(-1) puts the generator back where each new run of the program finds it.
+    <Fact>
+    Public Sub EachStartHidesOtherNumbers()
+        Dim tables As New List(Of Integer(,))
+        For run = 1 To 2
+            Rnd(-1)
+            Using form = Opened()
+                tables.Add(Field(form, "numcachés"))
+            End Using
+        Next
+        Assert.NotEqual(tables(0).Cast(Of Integer)(), tables(1).Cast(Of Integer)())
+    End Sub
+
     <Fact>
     Public Sub FiveClicksDrawMainBallsTheSixthTheBonusBallAndLaterClicksNothing()
         Using form = Opened()
