@@ -214,9 +214,6 @@ Public Class Form1
 
         Dim px As Integer = e.X
         Dim py As Integer = e.Y
-        Dim police As String = "Arial Black"
-        Dim brush As Brush = Brushes.Black
-        Dim taille As Integer = 9
         ' The count is raised before drawing, so nbnum reads 1 to 5 for main balls and 6 for the
         ' bonus ball.
         If nbnum = 6 Then
