@@ -271,9 +271,7 @@ Public Class Form1
     ''' Hands the address to the shell; an error from Process.Start reaches the caller.
     ''' </summary>
     Sub RunUrl(ByVal sUrl As String)
-        Dim p As New System.Diagnostics.Process()
         System.Diagnostics.Process.Start(sUrl, String.Empty)
-        p.Dispose()
     End Sub
 
     Private Sub FaireUnDonPaypalToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FaireUnDonPaypalToolStripMenuItem.Click
