@@ -48,7 +48,7 @@ Module fonctions
                 ' dx and dy may be negative or overflow the big image; pixels falling outside it
                 ' are dropped.
                 If couleur_courante <> couleur_a_ne_pas_dessiner AndAlso (i + dx >= 0 And j + dy >= 0 _
-                    And i + dx < w_grande_image - 0 And j + dy < h_grande_image - 0) Then
+                    And i + dx < w_grande_image And j + dy < h_grande_image) Then
                     grande_image.SetPixel(i + dx, j + dy, couleur_courante)
                 End If
 
